@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GainControlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GainCheckToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GainPositionSetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExposureModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SavesystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadsystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveshadedataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadshadedataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents offset_TrackBar1 As System.Windows.Forms.TrackBar
+    Friend WithEvents offset_TrackBar2 As System.Windows.Forms.TrackBar
+    Friend WithEvents offset_TrackBar3 As System.Windows.Forms.TrackBar
+    Friend WithEvents offset_TrackBar4 As System.Windows.Forms.TrackBar
+    Friend WithEvents offset_TrackBar6 As System.Windows.Forms.TrackBar
+    Friend WithEvents offset_TrackBar5 As System.Windows.Forms.TrackBar
+    Friend WithEvents off_dat_Label6 As System.Windows.Forms.Label
+    Friend WithEvents off_dat_Label5 As System.Windows.Forms.Label
+    Friend WithEvents ofs_Label6 As System.Windows.Forms.Label
+    Friend WithEvents ofs_Label5 As System.Windows.Forms.Label
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CPUVersionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FPGARevitionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IniToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConfigToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Save2MenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Load2MenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents gainGroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents gain12_text As System.Windows.Forms.TextBox
+    Friend WithEvents gain11_text As System.Windows.Forms.TextBox
+    Friend WithEvents gain10_text As System.Windows.Forms.TextBox
+    Friend WithEvents gain9_text As System.Windows.Forms.TextBox
+    Friend WithEvents gain8_text As System.Windows.Forms.TextBox
+    Friend WithEvents gain7_text As System.Windows.Forms.TextBox
+    Friend WithEvents gain_Label12 As System.Windows.Forms.Label
+    Friend WithEvents gain_Label11 As System.Windows.Forms.Label
+    Friend WithEvents gain_Label10 As System.Windows.Forms.Label
+    Friend WithEvents gain_Label9 As System.Windows.Forms.Label
+    Friend WithEvents gain_Label8 As System.Windows.Forms.Label
+    Friend WithEvents gain_Label7 As System.Windows.Forms.Label
+    Friend WithEvents gain_ScrollBar12 As System.Windows.Forms.HScrollBar
+    Friend WithEvents gain_ScrollBar11 As System.Windows.Forms.HScrollBar
+    Friend WithEvents gain_ScrollBar10 As System.Windows.Forms.HScrollBar
+    Friend WithEvents gain_ScrollBar9 As System.Windows.Forms.HScrollBar
+    Friend WithEvents gain_ScrollBar8 As System.Windows.Forms.HScrollBar
+    Friend WithEvents gain_ScrollBar7 As System.Windows.Forms.HScrollBar
+End Class

@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents offsetGroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents offset_TrackBar12 As System.Windows.Forms.TrackBar
+    Friend WithEvents offset_TrackBar11 As System.Windows.Forms.TrackBar
+    Friend WithEvents offset_TrackBar10 As System.Windows.Forms.TrackBar
+    Friend WithEvents off_dat_Label12 As System.Windows.Forms.Label
+    Friend WithEvents off_dat_Label11 As System.Windows.Forms.Label
+    Friend WithEvents ofs_Label12 As System.Windows.Forms.Label
+    Friend WithEvents ofs_Label11 As System.Windows.Forms.Label
+    Friend WithEvents off_dat_Label9 As System.Windows.Forms.Label
+    Friend WithEvents off_dat_Label8 As System.Windows.Forms.Label
+    Friend WithEvents off_dat_Label7 As System.Windows.Forms.Label
+    Friend WithEvents off_dat_Label10 As System.Windows.Forms.Label
+    Friend WithEvents ofs_Label10 As System.Windows.Forms.Label
+    Friend WithEvents ofs_Label9 As System.Windows.Forms.Label
+    Friend WithEvents ofs_Label8 As System.Windows.Forms.Label
+    Friend WithEvents ofs_Label7 As System.Windows.Forms.Label
+    Friend WithEvents offset_TrackBar7 As System.Windows.Forms.TrackBar
+    Friend WithEvents offset_TrackBar8 As System.Windows.Forms.TrackBar
+    Friend WithEvents offset_TrackBar9 As System.Windows.Forms.TrackBar
+    Friend WithEvents Control_ModeGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents BachRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents BreakUPButton As System.Windows.Forms.RadioButton
+    Friend WithEvents adcgainGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents again1_Button As System.Windows.Forms.RadioButton
+    Friend WithEvents again0_Button As System.Windows.Forms.RadioButton
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents adcgain_Text As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents adcgainScrollBar As System.Windows.Forms.HScrollBar
+    Friend WithEvents BachGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents minus_Button As System.Windows.Forms.Button
+    Friend WithEvents plus_Button As System.Windows.Forms.Button
+    Friend WithEvents WhiteBalanceSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents step10_RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents step1_RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents D1_gain_Button As System.Windows.Forms.Button
+    Friend WithEvents gainpos1_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents explt_Label As System.Windows.Forms.Label
+    Friend WithEvents exposureScrollBar2 As System.Windows.Forms.HScrollBar
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tl8500cl_save_MenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tl8500cl_load_MenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bank1SvaeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bank2SvaeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bank3SvaeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bank4SvaeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bank5SvaeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bank6SvaeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bank7SvaeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bank8SvaeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

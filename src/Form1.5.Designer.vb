@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Bank1LoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bank2LoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bank3LoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bank4LoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bank5LoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bank6LoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bank7LoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bank8LoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColorMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents time_Label As System.Windows.Forms.Label
+    Friend WithEvents ACL_Dgain_Label As System.Windows.Forms.Label
+    Friend WithEvents f1_pos_Label As System.Windows.Forms.Label
+    Friend WithEvents f1_posdat_Label As System.Windows.Forms.Label
+    Friend WithEvents Green_add_Button As System.Windows.Forms.Button
+    Friend WithEvents Green_sub_Button As System.Windows.Forms.Button
+    Friend WithEvents Bule_add_Button As System.Windows.Forms.Button
+    Friend WithEvents Bule_sub_Button As System.Windows.Forms.Button
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Red_add_Button As System.Windows.Forms.Button
+    Friend WithEvents Red_sub_Button As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents adc1_gain_mlc As System.Windows.Forms.Label
+    Friend WithEvents TLC7300UCLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TL16000CL8000CLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TL8500CLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TL8K35ACLTL8K7ACLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TL16KACLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TLC4K7ACLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Shdepld2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScanGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Scan_rateLabel As System.Windows.Forms.Label
+    Friend WithEvents Scan_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Expo_Button As System.Windows.Forms.Button
+    Friend WithEvents Scan_Button As System.Windows.Forms.Button
+    Friend WithEvents EXpo_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents TL16K5CLTLC16K5CLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents again_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents again_HScrollBar As System.Windows.Forms.HScrollBar
+    Friend WithEvents FBLDgainGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents DCH3_gain_HScrollBar As System.Windows.Forms.HScrollBar
+    Friend WithEvents DCH2_gain_HScrollBar As System.Windows.Forms.HScrollBar
+    Friend WithEvents DCH1_gain_HScrollBar As System.Windows.Forms.HScrollBar
+    Friend WithEvents DCH3_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DCH2_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DCH1_TextBox As System.Windows.Forms.TextBox
+End Class
