@@ -1,0 +1,11 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        ' The main form is Form1's default instance, the same Form1 that Module1 writes to.
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.TL_TooL.Form1
+        End Sub
+    End Class
+End Namespace
