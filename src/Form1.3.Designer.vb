@@ -6,6 +6,7 @@ Partial Class Form1
     Friend WithEvents GainPositionSetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExposureModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CustomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SavesystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LoadsystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -119,7 +119,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CustomToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CustomToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomToolStripMenuItem.Click
 
         Custom.Show()
     End Sub

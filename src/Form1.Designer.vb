@@ -158,6 +158,7 @@ Partial Class Form1
         Me.ExToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExposureModeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CustomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.exposureScrollBar = New System.Windows.Forms.HScrollBar
         Me.expt_Label = New System.Windows.Forms.Label
         Me.ExposureGroup = New System.Windows.Forms.GroupBox
@@ -1498,7 +1499,7 @@ Partial Class Form1
         '
         'ExToolStripMenuItem
         '
-        Me.ExToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExposureModeToolStripMenuItem, Me.CoToolStripMenuItem})
+        Me.ExToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExposureModeToolStripMenuItem, Me.CoToolStripMenuItem, Me.CustomToolStripMenuItem})
         Me.ExToolStripMenuItem.Name = "ExToolStripMenuItem"
         Me.ExToolStripMenuItem.Size = New System.Drawing.Size(27, 22)
         Me.ExToolStripMenuItem.Text = "_"
@@ -1514,6 +1515,12 @@ Partial Class Form1
         Me.CoToolStripMenuItem.Name = "CoToolStripMenuItem"
         Me.CoToolStripMenuItem.Size = New System.Drawing.Size(204, 22)
         Me.CoToolStripMenuItem.Text = "Confirmation"
+        '
+        'CustomToolStripMenuItem
+        '
+        Me.CustomToolStripMenuItem.Name = "CustomToolStripMenuItem"
+        Me.CustomToolStripMenuItem.Size = New System.Drawing.Size(204, 22)
+        Me.CustomToolStripMenuItem.Text = "Custom"
         '
         'exposureScrollBar
         '

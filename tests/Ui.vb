@@ -100,6 +100,34 @@ Friend Module Ui
         Return main
     End Function
 
+    ''' <summary>
+    ''' Fresh, then the port and the model picked in Com_Port and Camera_Select as at the start,
+    ''' for a job that needs no main window on screen.
+    ''' </summary>
+    Sub Connect(model As String, ParamArray presets As String())
+        Fresh(presets)
+        Forms.Com_Port.Show()
+        Forms.Com_Port.ComboBox1.SelectedItem = Port
+        Forms.Com_Port.Button1.PerformClick()
+        Forms.Camera_Select.Show()
+        Forms.Camera_Select.ComboBox1.SelectedItem = model
+        Forms.Camera_Select.Button1.PerformClick()
+    End Sub
+
+    ''' <summary>Moves a scroll bar as a user drags it: Value, then the Scroll event.</summary>
+    Sub Drag(bar As ScrollBar, value As Integer)
+        bar.Value = value
+        GetType(ScrollBar).GetMethod("OnScroll", BindingFlags.Instance Or BindingFlags.NonPublic).
+            Invoke(bar, {New ScrollEventArgs(ScrollEventType.ThumbPosition, value)})
+    End Sub
+
+    ''' <summary>Types text into a box and presses Enter.</summary>
+    Sub TypeAndEnter(box As TextBox, text As String)
+        box.Text = text
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).
+            Invoke(box, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
     ''' <summary>Fresh, then Open.</summary>
     Function Start(model As String, ParamArray presets As String()) As Form1
         Fresh(presets)
