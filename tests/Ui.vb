@@ -121,6 +121,20 @@ Friend Module Ui
             Invoke(bar, {New ScrollEventArgs(ScrollEventType.ThumbPosition, value)})
     End Sub
 
+    ''' <summary>Moves a track bar as a user drags it: Value, then the Scroll event.</summary>
+    Sub Drag(bar As TrackBar, value As Integer)
+        bar.Value = value
+        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.Instance Or BindingFlags.NonPublic).
+            Invoke(bar, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Calls a routine of the program that no control raises by itself.</summary>
+    Function CallPrivate(target As Object, name As String, ParamArray args As Object()) As Object
+        Dim t = If(TypeOf target Is Type, DirectCast(target, Type), target.GetType())
+        Return t.GetMethod(name, BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).
+            Invoke(If(TypeOf target Is Type, Nothing, target), args)
+    End Function
+
     ''' <summary>Types text into a box and presses Enter.</summary>
     Sub TypeAndEnter(box As TextBox, text As String)
         box.Text = text
