@@ -187,8 +187,9 @@ Public Class FBL_MODE_SET
 
     Private Sub ldelay_HScrollBar_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles ldelay_HScrollBar.Scroll
 
-        ' This reads the delay back from the camera and puts the bar and text at that value. The
-        ' bar always shows the camera's setting.
+        ' This writes the bar's value, then reads the delay back from the camera and puts the bar
+        ' and text at that value. The bar always shows the camera's setting.
+        send_com("ldelay=" & ldelay_HScrollBar.Value, READ_DATA)
         send_com("ldelay", READ_DATA)
         Dim LDELAY_HSET As String = Mid(READ_DATA, 1, 2)
         ldelay_TextBox.Text = LDELAY_HSET

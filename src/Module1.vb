@@ -588,8 +588,9 @@ GO_RDEND:
                 Form1.SerialPort1.Close()
             End If
             Form1.Label2.Text = r_data
-            ' This sub has no output parameter, so the reply is handed back through READ_DATA.
-            READ_DATA = r_data 'add_160215
+            ' This sub has no output parameter, so the reply is handed back through READ_DATA,
+            ' named with its module because the local read_data hides it.
+            Module1.READ_DATA = r_data 'add_160215
             dtTemp2 = Mid(r_data, 1, 2)
         End If
 

@@ -128,6 +128,15 @@ Friend Module Ui
             Invoke(bar, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Lets the window's timers run until done holds, for at most ten seconds.</summary>
+    Sub PumpUntil(done As Func(Of Boolean))
+        Dim deadline = DateTime.Now.AddSeconds(10)
+        Do Until done() OrElse DateTime.Now > deadline
+            Application.DoEvents()
+            Thread.Sleep(50)
+        Loop
+    End Sub
+
     ''' <summary>Calls a routine of the program that no control raises by itself.</summary>
     Function CallPrivate(target As Object, name As String, ParamArray args As Object()) As Object
         Dim t = If(TypeOf target Is Type, DirectCast(target, Type), target.GetType())
@@ -153,12 +162,16 @@ Friend Module Ui
         Expect(Function(f) TypeOf f Is T, Sub(f) act(DirectCast(f, T)))
     End Sub
 
-    ''' <summary>Keeps the text of the next message box and clicks its button number button.</summary>
-    Sub AnswerBox(Optional button As Integer = 0)
+    ''' <summary>
+    ''' Keeps the text of the next message box, runs whileShown, and clicks its button number
+    ''' button (0 is OK or Yes, 1 is No).
+    ''' </summary>
+    Sub AnswerBox(Optional button As Integer = 0, Optional whileShown As Action = Nothing)
         Dim boxType = GetType(Form).Assembly.GetType("System.Windows.Forms.MessageBox+MessageBoxForm")
         Expect(Function(f) boxType.IsInstanceOfType(f),
                Sub(f)
                    Boxes.Add(CStr(boxType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                   If whileShown IsNot Nothing Then whileShown()
                    DirectCast(boxType.GetField("buttons", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), Button())(button).PerformClick()
                End Sub)
     End Sub
