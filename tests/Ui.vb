@@ -74,9 +74,8 @@ Friend Module Ui
         Next
         If Camera IsNot Nothing Then Camera.Dispose()
         Camera = New CameraStandIn(Port)
-        For Each preset In presets
-            Dim eq = preset.IndexOf("="c)
-            Camera.Registers(preset.Substring(0, eq)) = preset.Substring(eq + 1)
+        For Each nameValue In presets
+            Camera.Preset(nameValue)
         Next
         Camera.Open()
         Camera.Start()
@@ -87,14 +86,8 @@ Friend Module Ui
     ''' Com_Port and the model in Camera_Select.
     ''' </summary>
     Function Open(model As String) As Form1
-        WhenShown(Of Com_Port)(Sub(f)
-                                   f.ComboBox1.SelectedItem = Port
-                                   f.Button1.PerformClick()
-                               End Sub)
-        WhenShown(Of Camera_Select)(Sub(f)
-                                        f.ComboBox1.SelectedItem = model
-                                        f.Button1.PerformClick()
-                                    End Sub)
+        WhenShown(Of Com_Port)(AddressOf ChoosePort)
+        WhenShown(Of Camera_Select)(Sub(f) ChooseModel(f, model))
         Dim main = TL_TooL.My.MyProject.Forms.Form1
         main.Show()
         Return main
@@ -107,11 +100,19 @@ Friend Module Ui
     Sub Connect(model As String, ParamArray presets As String())
         Fresh(presets)
         Forms.Com_Port.Show()
-        Forms.Com_Port.ComboBox1.SelectedItem = Port
-        Forms.Com_Port.Button1.PerformClick()
+        ChoosePort(Forms.Com_Port)
         Forms.Camera_Select.Show()
-        Forms.Camera_Select.ComboBox1.SelectedItem = model
-        Forms.Camera_Select.Button1.PerformClick()
+        ChooseModel(Forms.Camera_Select, model)
+    End Sub
+
+    Private Sub ChoosePort(f As Com_Port)
+        f.ComboBox1.SelectedItem = Port
+        f.Button1.PerformClick()
+    End Sub
+
+    Private Sub ChooseModel(f As Camera_Select, model As String)
+        f.ComboBox1.SelectedItem = model
+        f.Button1.PerformClick()
     End Sub
 
     ''' <summary>Moves a scroll bar as a user drags it: Value, then the Scroll event.</summary>

@@ -114,10 +114,15 @@ Public Class CameraStandIn
         Loop
     End Sub
 
+    ''' <summary>Stores a name=value pair in the registers, as the command of that form does.</summary>
+    Public Sub Preset(nameValue As String)
+        Dim eq = nameValue.IndexOf("="c)
+        Registers(nameValue.Substring(0, eq)) = nameValue.Substring(eq + 1)
+    End Sub
+
     Private Function Answer(command As String) As String
-        Dim eq = command.IndexOf("="c)
-        If eq >= 0 Then
-            Registers(command.Substring(0, eq)) = command.Substring(eq + 1)
+        If command.Contains("="c) Then
+            Preset(command)
             Return "OK"
         End If
         If command = "cfg" Then

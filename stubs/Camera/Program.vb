@@ -4,9 +4,8 @@
 Module Program
     Sub Main(args As String())
         Dim camera As New CameraStandIn(If(args.Length > 0, args(0), "/dev/ttyUSB9"))
-        For Each preset In args.Skip(1)
-            Dim eq = preset.IndexOf("="c)
-            camera.Registers(preset.Substring(0, eq)) = preset.Substring(eq + 1)
+        For Each nameValue In args.Skip(1)
+            camera.Preset(nameValue)
         Next
         camera.Open()
         Console.WriteLine("camera stand-in on " & camera.PortPath)
