@@ -12,6 +12,18 @@ dotnet build stubs/Camera/Camera.vbproj -nologo -v q
 mkdir -p obj
 sed 's#<dllmap dll="MonoPosixHelper"#<dllmap dll="MonoPosixHelper"><dllentry dll="libc.so.6" name="set_signal" target="abs"/></dllmap>\n&#' /etc/mono/config > obj/mono.config
 export MONO_CONFIG="$PWD/obj/mono.config"
+# The forms are laid out for a 6x12 font and Windows Forms scales them by the current one; Mono's
+# default sans-serif here measures 7x14 and pushes controls out of their fixed windows. This font
+# file keeps the system's and prefers Nimbus Sans (Helvetica's metrics, 6x12 at 8.25 pt).
+cat > obj/fonts.conf <<'XML'
+<?xml version="1.0"?>
+<!DOCTYPE fontconfig SYSTEM "fonts.dtd">
+<fontconfig>
+  <include ignore_missing="no">/etc/fonts/fonts.conf</include>
+  <alias binding="strong"><family>sans-serif</family><prefer><family>Nimbus Sans</family></prefer></alias>
+</fontconfig>
+XML
+export FONTCONFIG_FILE="$PWD/obj/fonts.conf"
 mono stubs/Camera/bin/Debug/net48/CameraStandIn.exe "$@" &
 camera=$!
 trap 'kill $camera' EXIT

@@ -7,5 +7,12 @@ Namespace My
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.TL_TooL.Form1
         End Sub
+
+        ' Mono draws no text in auto-sized labels with a border unless compatible text rendering is on.
+        Protected Shared Shadows ReadOnly Property UseCompatibleTextRendering() As Boolean
+            Get
+                Return True
+            End Get
+        End Property
     End Class
 End Namespace
