@@ -825,7 +825,7 @@ Partial Class Form1
         Me.BachGroupBox.Controls.Add(Me.minus_Button)
         Me.BachGroupBox.Controls.Add(Me.plus_Button)
         Me.BachGroupBox.Controls.Add(Me.Label3)
-        Me.BachGroupBox.Location = New System.Drawing.Point(242, 50)
+        Me.BachGroupBox.Location = New System.Drawing.Point(269, 91)
         Me.BachGroupBox.Name = "BachGroupBox"
         Me.BachGroupBox.Size = New System.Drawing.Size(296, 133)
         Me.BachGroupBox.TabIndex = 56
@@ -1604,7 +1604,6 @@ Partial Class Form1
         '
         'GroupBox6
         '
-        Me.GroupBox6.Controls.Add(Me.BachGroupBox)
         Me.GroupBox6.Controls.Add(Me.Button2)
         Me.GroupBox6.Controls.Add(Me.Label2)
         Me.GroupBox6.Controls.Add(Me.Button1)
@@ -2152,6 +2151,7 @@ Partial Class Form1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1185, 423)
+        Me.Controls.Add(Me.BachGroupBox)
         Me.Controls.Add(Me.FBLDgainGroupBox)
         Me.Controls.Add(Me.ScanGroupBox)
         Me.Controls.Add(Me.adcgainGroupBox)

@@ -71,6 +71,7 @@ Public Class MainWindowTests
                    Dim main = Ui.Start("TLC-7300UCL", presets)
                    main.BachRadioButton.PerformClick()
                    Assert.True(main.BachGroupBox.Visible)
+                   Assert.True(main.BachGroupBox.Parent.ClientRectangle.Contains(main.BachGroupBox.Bounds))
                    Assert.False(main.gainGroupBox.Enabled)
                    main.step10_RadioButton.PerformClick()
                    main.Red_add_Button.PerformClick()
