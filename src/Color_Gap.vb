@@ -145,15 +145,14 @@ Public Class Color_Gap
     End Sub
 
     ''' <summary>
-    ''' Runs when the button is unchecked as well as checked, and also when Load sets it. Reading
-    ''' the value at load therefore sends it straight back to the camera, and a switch makes both
-    ''' handlers send.
+    ''' Runs when the button is unchecked as well as checked, and also when Load sets it. Only the
+    ''' checked button sends, so reading the value at load sends it straight back to the camera.
     ''' </summary>
     Private Sub RevR_RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RevR_RadioButton1.CheckedChanged
-        Call send_com("reversex=1", READ_DATA)
+        If RevR_RadioButton1.Checked Then Call send_com("reversex=1", READ_DATA)
     End Sub
 
     Private Sub RevN_RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RevN_RadioButton1.CheckedChanged
-        Call send_com("reversex=0", READ_DATA)
+        If RevN_RadioButton1.Checked Then Call send_com("reversex=0", READ_DATA)
     End Sub
 End Class

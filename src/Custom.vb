@@ -22,25 +22,25 @@ Public Class Custom
         da2l_ScrollBar.Maximum = 255 + da2l_ScrollBar.LargeChange - 1
         'スクロールバーの値の更新（PCS_Controlに応答もらって設定）
         send_com("da_m1h", READ_DATA)
-        ' Only the first three characters of the reply are used, and they must form a number
-        ' within the bar's range, or setting Value throws.
+        ' Only the first three characters of the reply are used. A reply that is no number, such
+        ' as an error code, leaves the bar where it is; a number outside the bar's range throws.
         Dim getstr_value As String = Mid(READ_DATA, 1, 3)
-        da1h_ScrollBar.Value = getstr_value
+        If IsNumeric(getstr_value) Then da1h_ScrollBar.Value = getstr_value
         da1h_Label.Text = getstr_value
 
         send_com("da_m1l", READ_DATA)
         getstr_value = Mid(READ_DATA, 1, 3)
-        da1l_ScrollBar.Value = getstr_value
+        If IsNumeric(getstr_value) Then da1l_ScrollBar.Value = getstr_value
         da1l_Label.Text = getstr_value
 
         send_com("da_m2h", READ_DATA)
         getstr_value = Mid(READ_DATA, 1, 3)
-        da2h_ScrollBar.Value = getstr_value
+        If IsNumeric(getstr_value) Then da2h_ScrollBar.Value = getstr_value
         da2h_Label.Text = getstr_value
 
         send_com("da_m2l", READ_DATA)
         getstr_value = Mid(READ_DATA, 1, 3)
-        da2l_ScrollBar.Value = getstr_value
+        If IsNumeric(getstr_value) Then da2l_ScrollBar.Value = getstr_value
         da2l_Label.Text = getstr_value
 
 

@@ -42,17 +42,15 @@ Public Class DCF_checker
         DCF_SCAN_RATE_uSEC = usec
         DCF_clk_TextBox.Text = DCF_CAM_CLK
         usec = (1 / DCF_CAM_CLK) * 1000.0
-        ' The clock period is truncated to two decimals before the counts use it. 85 MHz gives
-        ' 11.7647 ns, which is kept as 11.76.
-        DCF_CLK_nSEC = ToRoundDown(usec, 2)
-        ' Assigning the E2 string back to a Double keeps only three significant digits. At 35000
-        ' Hz the period is 28.571 us, so active time 25.571e-6 becomes 2.56E-005.
-        DCF_AC_SEC = ((DCF_SCAN_RATE_uSEC - 3) / 1000000.0).ToString("E2")
-        Ac_sec_TextBox.Text = DCF_AC_SEC
-        DCF_INAC_SEC = (3.0 / 1000000.0).ToString("E2")
-        Inac_sec_TextBox.Text = DCF_INAC_SEC
+        ' The counts use the whole clock period and times; only the boxes show three significant
+        ' digits. At 35000 Hz the period is 28.571 us, so active time 25.571e-6 shows as 2.56E-005.
+        DCF_CLK_nSEC = usec
+        DCF_AC_SEC = (DCF_SCAN_RATE_uSEC - 3) / 1000000.0
+        Ac_sec_TextBox.Text = DCF_AC_SEC.ToString("E2")
+        DCF_INAC_SEC = 3.0 / 1000000.0
+        Inac_sec_TextBox.Text = DCF_INAC_SEC.ToString("E2")
         ' Clock count is seconds divided by the clock period in seconds. At 80 MHz (12.5 ns),
-        ' 2.56e-5 gives 2048 clocks and the fixed 3 us inactive gives 240.
+        ' 25.571e-6 gives 2045 clocks and the fixed 3 us inactive gives 240.
         usec = DCF_AC_SEC / (DCF_CLK_nSEC / 1000000000.0)
         Ac_clk_TextBox.Text = ToRoundDown(usec, 0)
         usec = DCF_INAC_SEC / (DCF_CLK_nSEC / 1000000000.0)
@@ -117,12 +115,12 @@ Public Class DCF_checker
         'クロック数を調整して、Active、Inactive数の設定が出来るか確認
         DCF_CAM_CLK = DCF_clk_TextBox.Text
         usec = (1 / DCF_CAM_CLK) * 1000.0
-        DCF_CLK_nSEC = ToRoundDown(usec, 2)
+        DCF_CLK_nSEC = usec
         '周期からACTIVEとして必要な秒数を出し、inactiveは３ｕであると仮定してカメラ設定ができるか調べる
-        DCF_AC_SEC = ((DCF_SCAN_RATE_uSEC - 3) / 1000000.0).ToString("E2")
-        Ac_sec_TextBox.Text = DCF_AC_SEC
-        DCF_INAC_SEC = (3.0 / 1000000.0).ToString("E2")
-        Inac_sec_TextBox.Text = DCF_INAC_SEC
+        DCF_AC_SEC = (DCF_SCAN_RATE_uSEC - 3) / 1000000.0
+        Ac_sec_TextBox.Text = DCF_AC_SEC.ToString("E2")
+        DCF_INAC_SEC = 3.0 / 1000000.0
+        Inac_sec_TextBox.Text = DCF_INAC_SEC.ToString("E2")
         usec = DCF_AC_SEC / (DCF_CLK_nSEC / 1000000000.0)
         Ac_clk_TextBox.Text = ToRoundDown(usec, 0)
         usec = DCF_INAC_SEC / (DCF_CLK_nSEC / 1000000000.0)
@@ -149,10 +147,10 @@ Public Class DCF_checker
         ' Inactive time is the period left after the exposure. An exposure longer than the period
         ' makes it negative.
         Dim Inactive_value As Double = DCF_SCAN_RATE_uSEC - Exposure_value
-        Dim Acsec As Double = (Exposure_value / 1000000.0).ToString("E2")
-        Ac_sec_TextBox2.Text = Acsec
-        Dim Inacsec As Double = (Inactive_value / 1000000.0).ToString("E2")
-        Inac_sec_TextBox2.Text = Inacsec
+        Dim Acsec As Double = Exposure_value / 1000000.0
+        Ac_sec_TextBox2.Text = Acsec.ToString("E2")
+        Dim Inacsec As Double = Inactive_value / 1000000.0
+        Inac_sec_TextBox2.Text = Inacsec.ToString("E2")
         ' This uses the clock period from the last camera selection or Scan_Rate_Button click, not
         ' the text box as it stands now.
         Dim usec As Double = Acsec / (DCF_CLK_nSEC / 1000000000.0)

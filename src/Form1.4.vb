@@ -10,18 +10,17 @@ Partial Public Class Form1
         ' outside the scroll bar's range throws here, before send_com, so no command goes out.
         Dim tmp As String = gain7_text.Text
         If e.KeyCode = Keys.Enter Then
-            ' tmp was read before the Enter check and stays a String, so the command carries the
-            ' text exactly as typed, spaces or leading zeros included.
+            ' The command carries the same whole number as the bar, as from channel 9 on.
             gain_ScrollBar7.Value = gain7_text.Text
-            send_com("ch7gain" & GAIN_POS & "=" & tmp, READ_DATA)
+            send_com("ch7gain" & GAIN_POS & "=" & CInt(tmp), READ_DATA)
         End If
     End Sub
     Private Sub gain8_text_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain8_text.KeyDown
         Dim tmp As String = gain8_text.Text
         If e.KeyCode = Keys.Enter Then
-            ' As in channel 7, the typed text is sent unconverted.
+            ' As in channel 7, the bar's whole number is sent.
             gain_ScrollBar8.Value = gain8_text.Text
-            send_com("ch8gain" & GAIN_POS & "=" & tmp, READ_DATA)
+            send_com("ch8gain" & GAIN_POS & "=" & CInt(tmp), READ_DATA)
         End If
     End Sub
     Private Sub gain9_text_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain9_text.KeyDown

@@ -5,10 +5,10 @@ Public Class Mode_setting
     End Sub
 
     ''' <summary>
-    ''' CheckedChanged fires on uncheck too, so each switch runs both handlers and sends both
-    ''' command pairs.
+    ''' CheckedChanged fires on uncheck too; only the button being checked sends its pair.
     ''' </summary>
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles base_RadioButton.CheckedChanged
+        If Not base_RadioButton.Checked Then Exit Sub
 
         send_com("scan_dir=2", READ_DATA)
         send_com("speed=1", READ_DATA)
@@ -17,6 +17,7 @@ Public Class Mode_setting
 
 
     Private Sub medium_RadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles medium_RadioButton.CheckedChanged
+        If Not medium_RadioButton.Checked Then Exit Sub
         send_com("scan_dir=0", READ_DATA)
         send_com("speed=0", READ_DATA)
     End Sub
@@ -26,9 +27,9 @@ Public Class Mode_setting
         FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         'デフォルト設定
         send_com("scan_dir", READ_DATA)
-        ' Case converts these characters to a number, so "2" and "02" both match; other replies
-        ' check neither button.
-        mode_data = Mid(READ_DATA, 1, 2)
+        ' The first character is compared as text with "2" and "0"; other replies check neither
+        ' button.
+        mode_data = Mid(READ_DATA, 1, 1)
         Select Case mode_data
             Case &H2
                 base_RadioButton.Checked = True

@@ -122,6 +122,7 @@ Module Module1
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Error101")
                 Camera_Select.Close()
+                Exit Sub
             End Try
             ' This gives the camera 90 ms to answer before the first read.
             Thread.Sleep(90)
@@ -141,6 +142,8 @@ GO_RDEND:
                     r_data = Form1.SerialPort1.ReadExisting()
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "Error102")
+                    ' A failed read is not retried: Mono's ReadExisting fails only after ReadTimeout.
+                    ct1 = 100
                 End Try
                 dtTemp2 = Mid(r_data, 1, 2)
                 If dtTemp2 = "OK" Then
@@ -169,7 +172,7 @@ GO_RDEND:
                     Thread.Sleep(200)
                 End If
 
-            Loop Until Form1.SerialPort1.BytesToRead > 0 Or ct1 = 100 Or ct = 500 Or r_data IsNot Nothing
+            Loop Until Form1.SerialPort1.BytesToRead > 0 Or ct1 = 100 Or ct = 500
 
             If Not (Form1.SerialPort1.IsOpen) Then
                 Form1.SerialPort1.Open()
@@ -519,6 +522,7 @@ GO_RDEND:
                 ' A send failure here closes Form1 as well as Camera_Select.
                 Form1.Close()
                 Camera_Select.Close()
+                Exit Sub
             End Try
 GO_RDEND:
             White_Balance.w_wait_Label.Text = ""

@@ -31,7 +31,7 @@ Public Class shade_cntrol
         Else
             s6_dat = dark_TextBox.Text
             Call send_com_wait("shd_to=" + s6_dat)
-            If CAMERA_NAME = "CALTADEX-16K5CL" Or CAMERA_NAME = "TLC-16K5CL" Or CAMERA_NAME = "TLC-16K5FBL" Then  ''CALTADEX-16K5CL
+            If CAMERA_NAME = "CALTADEX-16K5CL" Or CAMERA_NAME = "TLC-16K5CL" Or CAMERA_NAME = "CALTADEX-16K5FBL" Or CAMERA_NAME = "TLC-16K5FBL" Then  ''CALTADEX-16K5CL
 
                 If MessageBox.Show("Then put a cap the lens.", "Check!!", MessageBoxButtons.YesNo) = DialogResult.Yes Then
                     Call send_com("shade=1", READ_DATA)
@@ -99,9 +99,8 @@ Public Class shade_cntrol
 
             If CAMERA_NAME = "TLC-7500CLD" Then
                 Call send_com("shade=5", READ_DATA)
-            End If
 
-            If CAMERA_NAME = "CALTADEX-16K5CL" Or CAMERA_NAME = "TLC-16K5CL" Or CAMERA_NAME = "CALTADEX-16K5FBL" Or CAMERA_NAME = "TLC-16K5FBL" Then
+            ElseIf CAMERA_NAME = "CALTADEX-16K5CL" Or CAMERA_NAME = "TLC-16K5CL" Or CAMERA_NAME = "CALTADEX-16K5FBL" Or CAMERA_NAME = "TLC-16K5FBL" Then
                 Call send_com("shade=5", READ_DATA)
             Else
 

@@ -130,10 +130,12 @@ Public Class DialogRuleTests
                End Sub)
     End Sub
 
-    <Fact>
-    Sub Gray_calibration_on_CCD_sends_the_target_as_typed_then_shade_5()
+    <Theory>
+    <InlineData("TL-7400UCL")>
+    <InlineData("TLC-7500CLD")>
+    Sub Gray_calibration_on_CCD_sends_the_target_as_typed_then_shade_5_once(model As String)
         Ui.Run(Sub()
-                   Ui.Connect("TL-7400UCL")
+                   Ui.Connect(model)
                    Forms.Form1.TargetControlToolStripMenuItem.PerformClick()
                    Forms.shade_cntrol.gray_TextBox.Text = "200"
                    Dim targetAtBox As String = Nothing
@@ -141,6 +143,7 @@ Public Class DialogRuleTests
                    Forms.shade_cntrol.Button2.PerformClick()
                    Assert.Equal({"Remove the lens cap."}, Ui.Boxes)
                    Assert.Equal({"200", "5"}, {targetAtBox, Ui.Camera.Registers("shade")})
+                   Assert.Single(Ui.Camera.Received.Where(Function(c) c = "shade=5"))
                End Sub)
     End Sub
 
@@ -173,10 +176,10 @@ Public Class DialogRuleTests
                    ' A 2048 field over 4096 pixels; two pixels a clock halve the line rate.
                    Assert.Equal({"0.5", "10000", "100"}, {dcf.resolution_Label.Text, dcf.OP_Scan_rate_Label.Text, dcf.OP_usec_Label.Text})
                    dcf.Camera_ComboBox.SelectedItem = "TLC-7300UCL"
-                   dcf.Expo_TextBox.Text = "40"
+                   dcf.Expo_TextBox.Text = "41.25"
                    dcf.Expc2_Button.PerformClick()
-                   ' A 100 usec line at 16.66 ns a clock: 40 usec exposed, 60 not.
-                   Assert.Equal({"2400", "3601"}, {dcf.Ac_clk_TextBox2.Text, dcf.Inac_clk_TextBox2.Text})
+                   ' A 100 usec line is 6000 clocks at 60 MHz: 41.25 usec exposed, 58.75 not.
+                   Assert.Equal({"2475", "3525"}, {dcf.Ac_clk_TextBox2.Text, dcf.Inac_clk_TextBox2.Text})
                    dcf.Close()
                End Sub)
     End Sub

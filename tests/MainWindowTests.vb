@@ -11,6 +11,12 @@ Public Class MainWindowTests
                    Ui.Camera.Registers.TryRemove("check", Nothing)
                    main.Button1.PerformClick()
                    Assert.Equal("TL-7400UCL", main.Text)
+                   ' A port that no longer opens: the error is shown and the camera counts as not connected.
+                   IO.File.Delete(Ui.Port)
+                   Ui.AnswerBox()
+                   main.Button1.PerformClick()
+                   Assert.Equal("Camera not conected", main.Text)
+                   Assert.Single(Ui.Boxes)
                End Sub)
     End Sub
 

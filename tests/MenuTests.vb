@@ -193,6 +193,11 @@ Public Class MenuTests
                    Forms.Mode_setting.medium_RadioButton.PerformClick()
                    Assert.Equal({"0", "0"}, {Ui.Camera.Registers("scan_dir"), Ui.Camera.Registers("speed")})
                    Forms.Mode_setting.ok_Button.PerformClick()
+                   ' Opened again, it shows the mode just set and leaves the camera in it.
+                   Forms.Form1.TLC7300UCLToolStripMenuItem.PerformClick()
+                   Assert.True(Forms.Mode_setting.medium_RadioButton.Checked)
+                   Assert.Equal({"0", "0"}, {Ui.Camera.Registers("scan_dir"), Ui.Camera.Registers("speed")})
+                   Forms.Mode_setting.ok_Button.PerformClick()
                    CAMERA_NAME = "TL-7400UCL"
                    Ui.AnswerBox()
                    Forms.Form1.TLC7300UCLToolStripMenuItem.PerformClick()
@@ -241,6 +246,11 @@ Public Class MenuTests
                    Assert.Equal({"101", "102", "103", "104", "7", "5", "215"},
                                 {r("da_m1h"), r("da_m1l"), r("da_m2h"), r("da_m2l"), r("wlc0"), r("line_offset"), r("development")})
                    Assert.Equal("104", custom.da2l_Label.Text)
+                   ' A register that answers an error code leaves its bar alone; the others still load.
+                   custom.Close()
+                   r("da_m1h") = "NE"
+                   Forms.Form1.CustomToolStripMenuItem.PerformClick()
+                   Assert.Equal({0, 102}, {Forms.Custom.da1h_ScrollBar.Value, Forms.Custom.da1l_ScrollBar.Value})
                End Sub)
     End Sub
 

@@ -48,6 +48,8 @@ Public Class CameraStandIn
 
     ''' <summary>The camera's registers, by command name.</summary>
     Public ReadOnly Registers As New ConcurrentDictionary(Of String, String)
+    ''' <summary>Every command answered, in order.</summary>
+    Public ReadOnly Received As New ConcurrentQueue(Of String)
     Public ReadOnly PortPath As String
     Private saved As New Dictionary(Of String, String)
     Private master As Integer = -1
@@ -104,7 +106,9 @@ Public Class CameraStandIn
             Dim n = read(master, buf, New IntPtr(buf.Length)).ToInt32()
             For i = 0 To n - 1
                 If buf(i) = 13 Then
-                    Dim reply = Sjis.GetBytes(Answer(Sjis.GetString(line.ToArray()).Trim()) & vbCrLf)
+                    Dim command = Sjis.GetString(line.ToArray()).Trim()
+                    Received.Enqueue(command)
+                    Dim reply = Sjis.GetBytes(Answer(command) & vbCrLf)
                     write(master, reply, New IntPtr(reply.Length))
                     line.Clear()
                 ElseIf buf(i) <> 10 Then
