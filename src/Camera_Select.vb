@@ -32,7 +32,7 @@ Public Class Camera_Select
                     CAMERA_TAP = 1
             End Select
 
-            ' Farm_ini's model routines and Sync_and_Expc use the model number and revision.
+            ' Form_ini's model routines and Sync_and_Expc use the model number and revision.
             send_com("model", READ_DATA)
             CAMERA_NO = READ_DATA
             send_com("rev", READ_DATA)

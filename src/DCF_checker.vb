@@ -18,7 +18,7 @@ Public Class DCF_checker
     '初期設定 CALTADEX-16KACL
     Private Sub DCF_checker_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Setting the index raises SelectedIndexChanged, which already loads the first camera and
-        ' calls dcf_farm_ini before the lines below run.
+        ' calls dcf_form_ini before the lines below run.
         Camera_ComboBox.SelectedIndex = 0
         DCF_PIXEL_SIZE = 16384
         DCF_CAM_CLK = 80
@@ -32,10 +32,10 @@ Public Class DCF_checker
         Expo_TextBox.Text = 0
         DCF_PIXEL_LINE = 1
 
-        dcf_farm_ini()
+        dcf_form_ini()
     End Sub
     'スキャンレートとbase clockを設定して周期・公比・CLK数とinactiveの関係を探る
-    Private Sub dcf_farm_ini()
+    Private Sub dcf_form_ini()
         Scan_rate_TextBox.Text = DCF_SCAN_RATE
         Dim usec As Double = (1 / DCF_SCAN_RATE) * 1000000.0
         usec_Label.Text = ToRoundDown(usec, 2)
@@ -98,7 +98,7 @@ Public Class DCF_checker
                 DCF_SCAN_RATE = 19000
                 DCF_PIXEL_LINE = 2
         End Select
-        dcf_farm_ini()
+        dcf_form_ini()
     End Sub
 
     Private Sub Scan_rate_TextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles Scan_rate_TextBox.TextChanged

@@ -22,13 +22,13 @@ Partial Public Class Form1
 
         Com_ini()  ' COMポートの初期化
         ' Reset before the camera dialog. If the dialog closes without a choice, no case in
-        ' Farm_ini matches and the form keeps the narrow layout.
+        ' Form_ini matches and the form keeps the narrow layout.
         CAMERA_NAME = "No Select"
         Camera_Select.ShowDialog()  ' Call the Camera select form      
 
-        ' Farm_ini has to run before any reading. It sets the control ranges, and assigning a
+        ' Form_ini has to run before any reading. It sets the control ranges, and assigning a
         ' Value above Maximum throws ArgumentOutOfRangeException.
-        Farm_ini()  'フォームの初期設定
+        Form_ini()  'フォームの初期設定
 
         'Syncの読出し
         send_com("sync", READ_DATA)
@@ -70,7 +70,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Farm_ini()
+    Private Sub Form_ini()
         ' Only the TLC-7300UCL gets the wide form, the second gain and offset groups and the
         ' control-mode box. Every other name, "No Select" included, gets the 620-pixel layout.
         If (CAMERA_NAME = "TLC-7300UCL") Then
@@ -230,7 +230,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Reads the camera's gains into the controls. CMOS_CAMERA, CAMERA_NAME and CAMERA_TAP choose
     ''' the path, and each path uses its own reply widths and channel layout. Control ranges must
-    ''' already be set by Farm_ini.
+    ''' already be set by Form_ini.
     ''' </summary>
     Private Sub gain_ini()
         Dim label_data As String
@@ -378,14 +378,14 @@ Partial Public Class Form1
 
 
         Else    'CCD
-            Dim gain_code As Integer
+            Dim gain_len As Integer
 
             ' Four reply characters match the 0–1023 gain range of the TLC-7300UCL. Other CCD
             ' models use three characters for 0–255.
             If (CAMERA_NAME = "TLC-7300UCL") Then
-                gain_code = 4
+                gain_len = 4
             Else
-                gain_code = 3
+                gain_len = 3
             End If
 
             'GAIN Posの読出し
@@ -397,13 +397,13 @@ Partial Public Class Form1
             'GAIN1の読出し
             send_com("ch1gain" + GAIN_POS, READ_DATA)
             ' CCD replies go to CInt without the non-digit stripping used on the CMOS readings.
-            label_data = Mid(READ_DATA, 1, gain_code)
+            label_data = Mid(READ_DATA, 1, gain_len)
             gain_ScrollBar1.Value = CInt(label_data)
             gain1_text.Text = label_data
 
             'GAIN2の読出し
             send_com("ch2gain" + GAIN_POS, READ_DATA)
-            label_data = Mid(READ_DATA, 1, gain_code)
+            label_data = Mid(READ_DATA, 1, gain_len)
             gain_ScrollBar2.Value = CInt(label_data)
             gain2_text.Text = label_data
 
@@ -415,13 +415,13 @@ Partial Public Class Form1
                 'GAIN3の読出し
                 If (CAMERA_NAME = "TLC-2098CLD") Then    '2タップ CLD
                     send_com("ch4gain" + GAIN_POS, READ_DATA)
-                    label_data = Mid(READ_DATA, 1, gain_code)
+                    label_data = Mid(READ_DATA, 1, gain_len)
                     gain_ScrollBar4.Value = CInt(label_data)
                     gain4_text.Text = label_data
 
                 Else    '3タップ
                     send_com("ch3gain" + GAIN_POS, READ_DATA)
-                    label_data = Mid(READ_DATA, 1, gain_code)
+                    label_data = Mid(READ_DATA, 1, gain_len)
                     gain_ScrollBar3.Value = CInt(label_data)
                     gain3_text.Text = label_data
                 End If
@@ -429,19 +429,19 @@ Partial Public Class Form1
                 'GAIN4の読出し
                 If (CAMERA_TAP >= 4) Then
                     send_com("ch4gain" + GAIN_POS, READ_DATA)
-                    label_data = Mid(READ_DATA, 1, gain_code)
+                    label_data = Mid(READ_DATA, 1, gain_len)
                     gain_ScrollBar4.Value = CInt(label_data)
                     gain4_text.Text = label_data
 
                     If (CAMERA_TAP >= 5) Then
                         'GAIN5の読出し
                         send_com("ch5gain" + GAIN_POS, READ_DATA)
-                        label_data = Mid(READ_DATA, 1, gain_code)
+                        label_data = Mid(READ_DATA, 1, gain_len)
                         gain_ScrollBar5.Value = CInt(label_data)
                         gain5_text.Text = label_data
                         'GAIN6の読出し
                         send_com("ch6gain" + GAIN_POS, READ_DATA)
-                        label_data = Mid(READ_DATA, 1, gain_code)
+                        label_data = Mid(READ_DATA, 1, gain_len)
                         gain_ScrollBar6.Value = CInt(label_data)
                         gain6_text.Text = label_data
                     End If
@@ -451,38 +451,38 @@ Partial Public Class Form1
                     If (CAMERA_TAP >= 7) Then
                         'GAIN7の読出し
                         send_com("ch7gain" + GAIN_POS, READ_DATA)
-                        label_data = Mid(READ_DATA, 1, gain_code)
+                        label_data = Mid(READ_DATA, 1, gain_len)
                         gain_ScrollBar7.Value = CInt(label_data)
                         gain7_text.Text = label_data
 
                         'GAIN8の読出し
                         send_com("ch8gain" + GAIN_POS, READ_DATA)
-                        label_data = Mid(READ_DATA, 1, gain_code)
+                        label_data = Mid(READ_DATA, 1, gain_len)
                         gain_ScrollBar8.Value = CInt(label_data)
                         gain8_text.Text = label_data
 
                         'GAIN9の読出し
                         send_com("ch9gain" + GAIN_POS, READ_DATA)
-                        label_data = Mid(READ_DATA, 1, gain_code)
+                        label_data = Mid(READ_DATA, 1, gain_len)
                         gain_ScrollBar9.Value = CInt(label_data)
                         gain9_text.Text = label_data
 
 
                         'GAIN10の読出し
                         send_com("ch10gain" + GAIN_POS, READ_DATA)
-                        label_data = Mid(READ_DATA, 1, gain_code)
+                        label_data = Mid(READ_DATA, 1, gain_len)
                         gain_ScrollBar10.Value = CInt(label_data)
                         gain10_text.Text = label_data
 
                         'GAIN11の読出し
                         send_com("ch11gain" + GAIN_POS, READ_DATA)
-                        label_data = Mid(READ_DATA, 1, gain_code)
+                        label_data = Mid(READ_DATA, 1, gain_len)
                         gain_ScrollBar11.Value = CInt(label_data)
                         gain11_text.Text = label_data
 
                         'GAIN12の読出し
                         send_com("ch12gain" + GAIN_POS, READ_DATA)
-                        label_data = Mid(READ_DATA, 1, gain_code)
+                        label_data = Mid(READ_DATA, 1, gain_len)
                         gain_ScrollBar12.Value = CInt(label_data)
                         gain12_text.Text = label_data
 

@@ -36,8 +36,8 @@ Module Module1
     Dim lByte As New List(Of Byte)
 
     Public Sub send_com(ByVal send_dat As String, ByRef r_data As String)
-        Dim ComOpen As UInteger
-        Dim ComClosse As UInteger
+        Dim comport As UInteger
+        Dim comphandle As UInteger
         Dim send_data, read_data As String
         Dim dtTemp As UInteger
         Dim ct As Integer = 0
@@ -64,27 +64,27 @@ Module Module1
         ' API_COM = 1 uses the camera-link serial library; any other value uses SerialPort1 with
         ' COM_NO.
         If (API_COM = 1) Then
-            ' ComOpen is never assigned, so serial index 0 is always opened. The handle comes back
-            ' in ComClosse and is closed after the reply.
-            clSerialInit(ComOpen, ComClosse)
+            ' comport is never assigned, so serial index 0 is always opened. The handle comes back
+            ' in comphandle and is closed after the reply.
+            clSerialInit(comport, comphandle)
             send_data = send_dat & vbCr
             ' The byte count includes the appended CR. For example, "gainpos" + CR gives 8.
             dtTemp = CStr(send_data.Length)
-            COM_ERROR = clSerialWrite(ComClosse, send_data, dtTemp, 100)
+            COM_ERROR = clSerialWrite(comphandle, send_data, dtTemp, 100)
             Thread.Sleep(2)
 
             '受信
             Do
                 ' The reply is read one character at a time with a 1 ms timeout. It stops at CR or
                 ' after 10000 reads, which is at least 10000 × 2 ms = 20 s of sleeps alone.
-                Call clSerialRead(ComClosse, read_data, 1, 1)
+                Call clSerialRead(comphandle, read_data, 1, 1)
                 Thread.Sleep(2)
                 ' The terminating CR is kept at the end of r_data.
                 r_data = r_data & read_data
                 ct = ct + 1
             Loop Until read_data = vbCr Or ct = 10000
             Form1.Label2.Text = r_data
-            clSerialClose(ComClosse)
+            clSerialClose(comphandle)
             dtTemp2 = Mid(r_data, 1, 2)
             If dtTemp2 = "OK" Then
                 Form1.Label2.ForeColor = Color.Black
@@ -202,8 +202,8 @@ GO_RDEND:
     End Sub
 
     Public Sub readcfg_com(ByVal send_dat As String, ByRef r_data As String)
-        Dim ComOpen As UInteger
-        Dim ComClosse As UInteger
+        Dim comport As UInteger
+        Dim comphandle As UInteger
         Dim send_data, read_data As String
         Dim dtTemp2 As String
         Dim dtTemp As UInteger
@@ -215,10 +215,10 @@ GO_RDEND:
 
         If (API_COM = 1) Then
             Dim num_data As Integer
-            clSerialInit(ComOpen, ComClosse)
+            clSerialInit(comport, comphandle)
             send_data = send_dat & vbCr
             dtTemp = CStr(send_data.Length)
-            COM_ERROR = clSerialWrite(ComClosse, send_data, dtTemp, 100)
+            COM_ERROR = clSerialWrite(comphandle, send_data, dtTemp, 100)
             Thread.Sleep(5)
 
             '受信.......
@@ -226,7 +226,7 @@ GO_RDEND:
                 ' ct counts CRs and NUL characters since the last space, because a space resets
                 ' it. Reading ends at a NUL or once ct reaches 20, so multi-line configuration
                 ' replies are collected whole.
-                Call clSerialRead(ComClosse, read_data, 1, 10)
+                Call clSerialRead(comphandle, read_data, 1, 10)
                 r_data = r_data & read_data
                 num_data = Str(Asc(read_data))
 
@@ -241,7 +241,7 @@ GO_RDEND:
                 End If
 
             Loop Until num_data = 0 Or ct = 20
-            clSerialClose(ComClosse)
+            clSerialClose(comphandle)
 
             dtTemp2 = Mid(r_data, 1, 2)
 
@@ -464,8 +464,8 @@ GO_RDEND:
     ''' cancels. It shows progress on the White_Balance, shade_cntrol and Form1 labels.
     ''' </summary>
     Public Sub send_com_wait(ByVal send_dat)
-        Dim ComOpen As UInteger
-        Dim ComClosse As UInteger
+        Dim comport As UInteger
+        Dim comphandle As UInteger
         Dim send_data, read_data As String
         Dim dtTemp As UInteger
         Dim ct As Integer = 0
@@ -478,21 +478,21 @@ GO_RDEND:
         Dim r_data As String = ""
 
         If (API_COM = 1) Then
-            clSerialInit(ComOpen, ComClosse)
+            clSerialInit(comport, comphandle)
             send_data = send_dat & vbCr
             dtTemp = CStr(send_data.Length)
-            COM_ERROR = clSerialWrite(ComClosse, send_data, dtTemp, 100)
+            COM_ERROR = clSerialWrite(comphandle, send_data, dtTemp, 100)
             Thread.Sleep(2)
 
             '受信
             Do
-                Call clSerialRead(ComClosse, read_data, 1, 1)
+                Call clSerialRead(comphandle, read_data, 1, 1)
                 Thread.Sleep(2)
                 r_data = r_data & read_data
                 ct = ct + 1
             Loop Until read_data = vbCr Or ct = 10000
             Form1.Label2.Text = r_data
-            clSerialClose(ComClosse)
+            clSerialClose(comphandle)
             dtTemp2 = Mid(r_data, 1, 2)
             If dtTemp2 = "OK" Then
                 Form1.Label2.ForeColor = Color.Black

@@ -87,11 +87,11 @@ Public Class RuleTests
     <Theory>
     <InlineData("TLC-7300UCL", 867, 1023, 4)>
     <InlineData("TL-5150UCL", 620, 255, 3)>
-    Sub Farm_ini_sets_the_layout_and_gain_range_per_model(model As String, width As Integer, topGain As Integer, gainDigits As Integer)
+    Sub Form_ini_sets_the_layout_and_gain_range_per_model(model As String, width As Integer, topGain As Integer, gainDigits As Integer)
         Ui.Run(Sub()
                    Ui.Connect(model)
                    Dim main = Forms.Form1
-                   Ui.CallPrivate(main, "Farm_ini")
+                   Ui.CallPrivate(main, "Form_ini")
                    Assert.Equal(width, main.Width)
                    Assert.Equal(topGain, main.gain_ScrollBar6.Maximum - main.gain_ScrollBar6.LargeChange + 1)
                    Assert.Equal(gainDigits, main.gain1_text.MaxLength)
@@ -100,11 +100,11 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Sub Farm_ini_narrows_the_16K5_analog_and_adc_gain_ranges()
+    Sub Form_ini_narrows_the_16K5_analog_and_adc_gain_ranges()
         Ui.Run(Sub()
                    Ui.Connect("TLC-16K5CL")
                    Dim main = Forms.Form1
-                   Ui.CallPrivate(main, "Farm_ini")
+                   Ui.CallPrivate(main, "Form_ini")
                    Assert.Equal(7, main.again_HScrollBar.Maximum - main.again_HScrollBar.LargeChange + 1)
                    Assert.Equal(56, main.adcgainScrollBar.Maximum - main.adcgainScrollBar.LargeChange + 1)
                End Sub)
