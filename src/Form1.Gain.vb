@@ -214,18 +214,14 @@ Partial Public Class Form1
     ''' closed.
     ''' </summary>
     Private Sub Com_ini()
-        Dim ret As Integer
         Dim comport, comphandle As UInt32
-        Dim result As Integer
 
         ' clSerialInit's result is kept in COM_ERROR. Only 10005 is reported; any other code
         ' passes silently.
         If (API_COM = 1) Then
-            ret = clSerialInit(comport, comphandle)
-            COM_ERROR = ret
+            COM_ERROR = clSerialInit(comport, comphandle)
             clSerialClose(comphandle)
-            result = COM_ERROR
-            Select Case result
+            Select Case COM_ERROR
 
                 Case 10005
                     MsgBox("not valid")

@@ -4,9 +4,6 @@ Imports System.IO.Ports
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private encUni As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift-jis")
-    Private encSjis As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift-jis")
-
     Public Sub New()
         InitializeComponent()
     End Sub

@@ -6,13 +6,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' This stays Nothing, not an empty string, until something assigns it. Instance members such
-    ''' as .Length or .Substring throw NullReferenceException on Nothing, while VB functions such as
-    ''' Len treat it as zero length.
-    ''' </summary>
-    Private TEST_BUFF As String
-
-    ''' <summary>
     ''' The Windows Forms designer registers non-visual components that need disposing in this
     ''' container. Keep it for any such component added by hand, so that it is released together
     ''' with the form.

@@ -31,9 +31,7 @@ Module Module1
     Declare Function clSerialWrite Lib "clsersis.dll" (ByVal serialRef As IntPtr, ByVal buffer As String, ByRef bufferSize As UInteger, ByVal SerialTimeout As UInteger) As Integer
     Declare Function clSerialRead Lib "clsersis.dll" (ByVal serialRef As IntPtr, ByVal r_buffer As String, ByRef bufferSize As UInteger, ByVal SerialTimeout As UInteger) As Integer
 
-    Private encUni As Encoding = Encoding.GetEncoding("shift-jis")
     Private encSjis As Encoding = Encoding.GetEncoding("shift-jis")
-    Dim lByte As New List(Of Byte)
 
     Public Sub send_com(ByVal send_dat As String, ByRef r_data As String)
         Dim comport As UInteger
@@ -47,8 +45,7 @@ Module Module1
         ' While the left mouse button is held down, any command without "offset" in it is dropped
         ' and nothing is sent. This happens before r_data is cleared, so the caller's variable
         ' keeps its old value.
-        dtTemp2 = send_dat.IndexOf("offset")
-        If dtTemp2 >= 0 Then
+        If send_dat.IndexOf("offset") >= 0 Then
         Else
             If (Control.MouseButtons And MouseButtons.Left) = MouseButtons.Left Then
                 Return
@@ -69,7 +66,7 @@ Module Module1
             clSerialInit(comport, comphandle)
             send_data = send_dat & vbCr
             ' The byte count includes the appended CR. For example, "gainpos" + CR gives 8.
-            dtTemp = CStr(send_data.Length)
+            dtTemp = send_data.Length
             COM_ERROR = clSerialWrite(comphandle, send_data, dtTemp, 100)
             Thread.Sleep(2)
 
@@ -179,8 +176,7 @@ GO_RDEND:
                 Thread.Sleep(200)
 
             End If
-            dtTemp2 = Form1.SerialPort1.BytesToRead
-            If dtTemp2 > 0 Then
+            If Form1.SerialPort1.BytesToRead > 0 Then
                 GoTo GO_RDEND
             End If
 
@@ -195,7 +191,6 @@ GO_RDEND:
                 Thread.Sleep(100)
             End If
             Form1.Label2.Text = r_data
-            dtTemp2 = Mid(r_data, 1, 2)
 
         End If
 
@@ -217,7 +212,7 @@ GO_RDEND:
             Dim num_data As Integer
             clSerialInit(comport, comphandle)
             send_data = send_dat & vbCr
-            dtTemp = CStr(send_data.Length)
+            dtTemp = send_data.Length
             COM_ERROR = clSerialWrite(comphandle, send_data, dtTemp, 100)
             Thread.Sleep(5)
 
@@ -472,7 +467,6 @@ GO_RDEND:
         Dim ct1 As Integer = 0
         Dim dtTemp2 As String
 
-        dtTemp2 = Mid(send_dat, 4, 6)
         Form1.SerialPort1.Close()
         read_data = " "
         Dim r_data As String = ""
@@ -480,7 +474,7 @@ GO_RDEND:
         If (API_COM = 1) Then
             clSerialInit(comport, comphandle)
             send_data = send_dat & vbCr
-            dtTemp = CStr(send_data.Length)
+            dtTemp = send_data.Length
             COM_ERROR = clSerialWrite(comphandle, send_data, dtTemp, 100)
             Thread.Sleep(2)
 
@@ -583,8 +577,7 @@ GO_RDEND:
             OK_CANCEL = ""
 
             If Not (Form1.SerialPort1.IsOpen) Then Form1.SerialPort1.Open()
-            dtTemp2 = Form1.SerialPort1.BytesToRead
-            If dtTemp2 > 0 Then
+            If Form1.SerialPort1.BytesToRead > 0 Then
                 GoTo GO_RDEND
             End If
             If Form1.SerialPort1.IsOpen Then
@@ -595,7 +588,6 @@ GO_RDEND:
             ' This sub has no output parameter, so the reply is handed back through READ_DATA,
             ' named with its module because the local read_data hides it.
             Module1.READ_DATA = r_data 'add_160215
-            dtTemp2 = Mid(r_data, 1, 2)
         End If
 
     End Sub
