@@ -286,7 +286,7 @@ Public Class CMOS_Settings
         SPEED_STATE = 0
     End Sub
 
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles antb_on_Button.CheckedChanged
+    Private Sub antb_on_Button_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles antb_on_Button.CheckedChanged
         Call send_com("antb=1", READ_DATA)
     End Sub
 

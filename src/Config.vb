@@ -74,7 +74,7 @@ Public Class Config
 
     End Sub
 
-    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles sendButton.Click
+    Private Sub sendButton_Click(sender As System.Object, e As System.EventArgs) Handles sendButton.Click
         Dim cmd As String
         cmd = TextBox2.Text
         ' The command is echoed with no break before it; the reply follows after vbCrLf.

@@ -46,12 +46,12 @@ Public Class Custom
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles line_Button.Click
+    Private Sub line_Button_Click(sender As Object, e As EventArgs) Handles line_Button.Click
         line_dat = line_TextBox.Text
         send_com("line_offset=" & line_dat, READ_DATA)
     End Sub
 
-    Private Sub HScrollBar1_Scroll(sender As Object, e As ScrollEventArgs) Handles da1h_ScrollBar.Scroll
+    Private Sub da1h_ScrollBar_Scroll(sender As Object, e As ScrollEventArgs) Handles da1h_ScrollBar.Scroll
         Dim daval_str As String
         ' Scroll fires on every step of a drag, so each step sends its own da_m1h command.
         daval_str = da1h_ScrollBar.Value

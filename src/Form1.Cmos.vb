@@ -124,7 +124,7 @@ Partial Public Class Form1
         Custom.Show()
     End Sub
 
-    Private Sub SaveFFConlyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tl8500cl_save_MenuItem.Click
+    Private Sub tl8500cl_save_MenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tl8500cl_save_MenuItem.Click
 
     End Sub
 
@@ -136,7 +136,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Gain12_text_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gain12_text.KeyDown
+    Private Sub gain12_text_KeyDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gain12_text.KeyDown
 
     End Sub
 

@@ -303,7 +303,7 @@ Partial Public Class Form1
     ''' Individual mode: gains are reloaded, the per-channel groups are enabled, and the batch box
     ''' is hidden.
     ''' </summary>
-    Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BreakUPButton.CheckedChanged
+    Private Sub BreakUPButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BreakUPButton.CheckedChanged
         Call gain_ini()
         gainGroupBox.Enabled = True
         gainGroupBox2.Enabled = True
@@ -313,97 +313,97 @@ Partial Public Class Form1
     ''' Batch mode: gain data is fetched, and the per-channel groups are disabled so only the batch
     ''' controls act.
     ''' </summary>
-    Private Sub RadioButton8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BachRadioButton.CheckedChanged
+    Private Sub BachRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BachRadioButton.CheckedChanged
         Call get_gaindata()
         gainGroupBox.Enabled = False
         gainGroupBox2.Enabled = False
 
         BachGroupBox.Visible = True
     End Sub
-    Private Sub HScrollBar1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gain_ScrollBar1.Scroll
-        Dim gainpos_data As String
-        gainpos_data = gain_ScrollBar1.Value
+    Private Sub gain_ScrollBar1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gain_ScrollBar1.Scroll
+        Dim gain_value As String
+        gain_value = gain_ScrollBar1.Value
         ' Command format: with GAIN_POS "1" and a value of 120, the camera receives
         ' "ch1gain1=120".
-        send_com("ch1gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
-        gain1_text.Text = gainpos_data
+        send_com("ch1gain" & GAIN_POS & "=" & gain_value, READ_DATA)
+        gain1_text.Text = gain_value
     End Sub
     Private Sub gain_ScrollBar2_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gain_ScrollBar2.Scroll
-        Dim gainpos_data As String
-        gainpos_data = gain_ScrollBar2.Value
-        send_com("ch2gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
-        gain2_text.Text = gainpos_data
+        Dim gain_value As String
+        gain_value = gain_ScrollBar2.Value
+        send_com("ch2gain" & GAIN_POS & "=" & gain_value, READ_DATA)
+        gain2_text.Text = gain_value
     End Sub
     Private Sub gain_ScrollBar3_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gain_ScrollBar3.Scroll
-        Dim gainpos_data As String
-        gainpos_data = gain_ScrollBar3.Value
-        send_com("ch3gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
-        gain3_text.Text = gainpos_data
+        Dim gain_value As String
+        gain_value = gain_ScrollBar3.Value
+        send_com("ch3gain" & GAIN_POS & "=" & gain_value, READ_DATA)
+        gain3_text.Text = gain_value
     End Sub
     Private Sub gain_ScrollBar4_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gain_ScrollBar4.Scroll
-        Dim gainpos_data As String
-        gainpos_data = gain_ScrollBar4.Value
-        send_com("ch4gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
-        gain4_text.Text = gainpos_data
+        Dim gain_value As String
+        gain_value = gain_ScrollBar4.Value
+        send_com("ch4gain" & GAIN_POS & "=" & gain_value, READ_DATA)
+        gain4_text.Text = gain_value
     End Sub
     Private Sub gain_ScrollBar5_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gain_ScrollBar5.Scroll
-        Dim gainpos_data As String
-        gainpos_data = gain_ScrollBar5.Value
-        send_com("ch5gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
-        gain5_text.Text = gainpos_data
+        Dim gain_value As String
+        gain_value = gain_ScrollBar5.Value
+        send_com("ch5gain" & GAIN_POS & "=" & gain_value, READ_DATA)
+        gain5_text.Text = gain_value
     End Sub
     Private Sub gain_ScrollBar6_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gain_ScrollBar6.Scroll
-        Dim gainpos_data As String
-        gainpos_data = gain_ScrollBar6.Value
-        send_com("ch6gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
-        gain6_text.Text = gainpos_data
+        Dim gain_value As String
+        gain_value = gain_ScrollBar6.Value
+        send_com("ch6gain" & GAIN_POS & "=" & gain_value, READ_DATA)
+        gain6_text.Text = gain_value
     End Sub
-    Private Sub HScrollBar7_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gain_ScrollBar7.Scroll
-        Dim gainpos_data As String
-        gainpos_data = gain_ScrollBar7.Value
-        send_com("ch7gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
-        gain7_text.Text = gainpos_data
+    Private Sub gain_ScrollBar7_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gain_ScrollBar7.Scroll
+        Dim gain_value As String
+        gain_value = gain_ScrollBar7.Value
+        send_com("ch7gain" & GAIN_POS & "=" & gain_value, READ_DATA)
+        gain7_text.Text = gain_value
     End Sub
     Private Sub gain_ScrollBar8_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gain_ScrollBar8.Scroll
-        Dim gainpos_data As String
-        gainpos_data = gain_ScrollBar8.Value
-        send_com("ch8gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
-        gain8_text.Text = gainpos_data
+        Dim gain_value As String
+        gain_value = gain_ScrollBar8.Value
+        send_com("ch8gain" & GAIN_POS & "=" & gain_value, READ_DATA)
+        gain8_text.Text = gain_value
     End Sub
     Private Sub gain_ScrollBar9_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gain_ScrollBar9.Scroll
-        Dim gainpos_data As String
-        gainpos_data = gain_ScrollBar9.Value
-        send_com("ch9gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
-        gain9_text.Text = gainpos_data
+        Dim gain_value As String
+        gain_value = gain_ScrollBar9.Value
+        send_com("ch9gain" & GAIN_POS & "=" & gain_value, READ_DATA)
+        gain9_text.Text = gain_value
     End Sub
     Private Sub gain_ScrollBar10_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gain_ScrollBar10.Scroll
-        Dim gainpos_data As String
-        gainpos_data = gain_ScrollBar10.Value
-        send_com("ch10gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
-        gain10_text.Text = gainpos_data
+        Dim gain_value As String
+        gain_value = gain_ScrollBar10.Value
+        send_com("ch10gain" & GAIN_POS & "=" & gain_value, READ_DATA)
+        gain10_text.Text = gain_value
     End Sub
     Private Sub gain_ScrollBar11_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gain_ScrollBar11.Scroll
-        Dim gainpos_data As String
-        gainpos_data = gain_ScrollBar11.Value
-        send_com("ch11gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
-        gain11_text.Text = gainpos_data
+        Dim gain_value As String
+        gain_value = gain_ScrollBar11.Value
+        send_com("ch11gain" & GAIN_POS & "=" & gain_value, READ_DATA)
+        gain11_text.Text = gain_value
     End Sub
     Private Sub gain_ScrollBar12_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gain_ScrollBar12.Scroll
-        Dim gainpos_data As String
-        gainpos_data = gain_ScrollBar12.Value
-        send_com("ch12gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
-        gain12_text.Text = gainpos_data
+        Dim gain_value As String
+        gain_value = gain_ScrollBar12.Value
+        send_com("ch12gain" & GAIN_POS & "=" & gain_value, READ_DATA)
+        gain12_text.Text = gain_value
     End Sub
-    Private Sub HScrollBar1_Scroll_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles adcgainScrollBar.Scroll
-        Dim gainpos_data As String
+    Private Sub adcgainScrollBar_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles adcgainScrollBar.Scroll
+        Dim gain_value As String
         ' These models skip the sync/expc bracketing and write logrl directly.
         If (CAMERA_NAME = "CALTADEX-16K5CL") Or _
         (CAMERA_NAME = "TLC-16K5CL") Or _
         (CAMERA_NAME = "CALTADEX-16K5FBL") Or _
          (CAMERA_NAME = "TLC-16K5FBL") Then
-            gainpos_data = adcgainScrollBar.Value
-            send_com("logrl=" & gainpos_data, READ_DATA)
-            adcgain_Text.Text = gainpos_data
+            gain_value = adcgainScrollBar.Value
+            send_com("logrl=" & gain_value, READ_DATA)
+            adcgain_Text.Text = gain_value
 
         ElseIf (SYNC_STATE = "1") Then
             ' While sync is 1, the logrl write is bracketed: sync goes to 2 and expc to 0 first,
@@ -411,20 +411,20 @@ Partial Public Class Form1
             send_com("sync=2", READ_DATA)
             send_com("expc=0", READ_DATA)
 
-            gainpos_data = adcgainScrollBar.Value
-            send_com("logrl=" & gainpos_data, READ_DATA)
-            adcgain_Text.Text = gainpos_data
+            gain_value = adcgainScrollBar.Value
+            send_com("logrl=" & gain_value, READ_DATA)
+            adcgain_Text.Text = gain_value
             send_com("sync=1", READ_DATA)
             send_com("expc=" & EXPC_STATE, READ_DATA)
         Else
-            gainpos_data = adcgainScrollBar.Value
-            send_com("logrl=" & gainpos_data, READ_DATA)
-            adcgain_Text.Text = gainpos_data
+            gain_value = adcgainScrollBar.Value
+            send_com("logrl=" & gain_value, READ_DATA)
+            adcgain_Text.Text = gain_value
 
         End If
 
     End Sub
-    Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles again0_Button.CheckedChanged
+    Private Sub again0_Button_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles again0_Button.CheckedChanged
         ' Same bracketing as the logrl write. With sync at 1, sync and expc change before "again"
         ' is sent and are restored afterwards.
         If (SYNC_STATE = "1") Then
@@ -438,7 +438,7 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles again1_Button.CheckedChanged
+    Private Sub again1_Button_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles again1_Button.CheckedChanged
         If (SYNC_STATE = "1") Then
             send_com("sync=2", READ_DATA)
             send_com("expc=0", READ_DATA)
@@ -512,124 +512,124 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles D1_gain_Button.Click
-        Dim gainpos_data As String
+    Private Sub D1_gain_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles D1_gain_Button.Click
+        Dim gain_value As String
         Dim str_adc As String
         ' The text box value is used as typed. The camera model decides which gain commands
         ' receive it.
-        gainpos_data = gainpos1_TextBox.Text
+        gain_value = gainpos1_TextBox.Text
         ' Only the first three characters of the text are sent. For example, "1234" sends "123".
-        gainpos_data = Microsoft.VisualBasic.Mid$(gainpos_data, 1, 3)
+        gain_value = Microsoft.VisualBasic.Mid$(gain_value, 1, 3)
         If (CAMERA_NAME = "CALTADEX-8500CL") Then
-            send_com("ch1gain1=" & gainpos_data, READ_DATA)
+            send_com("ch1gain1=" & gain_value, READ_DATA)
         ElseIf (CAMERA_NAME = "CALTADEX-16000CL") Then
             ' GAIN_POS is refreshed from the camera before the same value is written to each
             ' channel's gain at that position.
             send_com("gainpos", READ_DATA)
             GAIN_POS = Microsoft.VisualBasic.Mid$(READ_DATA, 1, 1)
-            send_com_wait("ch1gain" & GAIN_POS & "=" & gainpos_data)
-            send_com_wait("ch2gain" & GAIN_POS & "=" & gainpos_data)
-            send_com_wait("ch3gain" & GAIN_POS & "=" & gainpos_data)
-            send_com_wait("ch4gain" & GAIN_POS & "=" & gainpos_data)
-            send_com_wait("ch5gain" & GAIN_POS & "=" & gainpos_data)
-            send_com_wait("ch5gain" & GAIN_POS & "=" & gainpos_data)
-            send_com_wait("ch6gain" & GAIN_POS & "=" & gainpos_data)
-            send_com_wait("ch7gain" & GAIN_POS & "=" & gainpos_data)
-            send_com_wait("ch8gain" & GAIN_POS & "=" & gainpos_data)
+            send_com_wait("ch1gain" & GAIN_POS & "=" & gain_value)
+            send_com_wait("ch2gain" & GAIN_POS & "=" & gain_value)
+            send_com_wait("ch3gain" & GAIN_POS & "=" & gain_value)
+            send_com_wait("ch4gain" & GAIN_POS & "=" & gain_value)
+            send_com_wait("ch5gain" & GAIN_POS & "=" & gain_value)
+            send_com_wait("ch5gain" & GAIN_POS & "=" & gain_value)
+            send_com_wait("ch6gain" & GAIN_POS & "=" & gain_value)
+            send_com_wait("ch7gain" & GAIN_POS & "=" & gain_value)
+            send_com_wait("ch8gain" & GAIN_POS & "=" & gain_value)
         Else
-            send_com("ch1gain1=" & gainpos_data, READ_DATA)
+            send_com("ch1gain1=" & gain_value, READ_DATA)
         End If
 
         ' Displayed multiplier per model. For a value of 64: 1 + 0.0156 × 64 ≈ 2.0 for 16K5, 1 +
         ' 64 / 64 = 2 for 4K7A, and 1 + 0.125 × 64 = 9 for the rest.
         If (CAMERA_NAME = "CALTADEX-16K5CL") Or _
          (CAMERA_NAME = "TLC-16K5CL") Then
-            str_adc = 1 + 0.0156 * gainpos_data
+            str_adc = 1 + 0.0156 * gain_value
         ElseIf (CAMERA_NAME = "TLC-4K7ACL") Then
-            str_adc = 1 + gainpos_data / 64
+            str_adc = 1 + gain_value / 64
         Else
-            str_adc = 1 + 0.125 * gainpos_data
+            str_adc = 1 + 0.125 * gain_value
         End If
         ' str_adc holds text here, so + joins the suffix onto the number.
         adc1_gain_mlc.Text = str_adc + "倍"
     End Sub
 
-    Private Sub gainpos_TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gainpos1_TextBox.KeyDown
-        Dim gainpos_data As String
+    Private Sub gainpos1_TextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gainpos1_TextBox.KeyDown
+        Dim gain_value As String
         Dim str_adc As String
-        gainpos_data = gainpos1_TextBox.Text
+        gain_value = gainpos1_TextBox.Text
         ' KeyDown runs before the key reaches the box, so Text here is the contents before this
         ' keystroke.
         If e.KeyCode = Windows.Forms.Keys.Return Then
-            send_com("ch1gain1=" & gainpos_data, READ_DATA)
+            send_com("ch1gain1=" & gain_value, READ_DATA)
         End If
-        If IsNumeric(gainpos_data) Then
+        If IsNumeric(gain_value) Then
             ' Always uses the 0.125 step, whatever the model. For example, 8 gives 1 + 0.125 × 8 =
             ' 2.
-            str_adc = 1 + 0.125 * gainpos_data
+            str_adc = 1 + 0.125 * gain_value
             adc1_gain_mlc.Text = str_adc + "倍"
         End If
     End Sub
 
-    Private Sub Adcgain_Text_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles adcgain_Text.KeyDown
-        Dim gainpos_data As String
-        gainpos_data = adcgain_Text.Text
+    Private Sub adcgain_Text_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles adcgain_Text.KeyDown
+        Dim gain_value As String
+        gain_value = adcgain_Text.Text
         If e.KeyCode = Windows.Forms.Keys.Return Then
             ' The scroll bar is assigned first. Text that is not numeric or is out of range throws
             ' here, so logrl is never sent with it.
             adcgainScrollBar.Value = adcgain_Text.Text
-            send_com("logrl=" & gainpos_data, READ_DATA)
+            send_com("logrl=" & gain_value, READ_DATA)
         End If
     End Sub
 
-    Private Sub gain1_text_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain1_text.KeyDown
-        Dim gainpos_data As String
-        gainpos_data = gain1_text.Text
+    Private Sub gain1_text_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain1_text.KeyDown
+        Dim gain_value As String
+        gain_value = gain1_text.Text
         If e.KeyCode = Windows.Forms.Keys.Return Then
             ' Assigning the scroll bar first means a value outside its range throws before any
             ' command is sent.
             gain_ScrollBar1.Value = gain1_text.Text
-            send_com("ch1gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
+            send_com("ch1gain" & GAIN_POS & "=" & gain_value, READ_DATA)
         End If
     End Sub
-    Private Sub gain2_text_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain2_text.KeyDown
-        Dim gainpos_data As String
-        gainpos_data = gain2_text.Text
+    Private Sub gain2_text_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain2_text.KeyDown
+        Dim gain_value As String
+        gain_value = gain2_text.Text
         If e.KeyCode = Windows.Forms.Keys.Return Then
             gain_ScrollBar2.Value = gain2_text.Text
-            send_com("ch2gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
+            send_com("ch2gain" & GAIN_POS & "=" & gain_value, READ_DATA)
         End If
     End Sub
-    Private Sub gain3_text_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain3_text.KeyDown
-        Dim gainpos_data As String
-        gainpos_data = gain3_text.Text
+    Private Sub gain3_text_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain3_text.KeyDown
+        Dim gain_value As String
+        gain_value = gain3_text.Text
         If e.KeyCode = Windows.Forms.Keys.Return Then
             gain_ScrollBar3.Value = gain3_text.Text
-            send_com("ch3gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
+            send_com("ch3gain" & GAIN_POS & "=" & gain_value, READ_DATA)
         End If
     End Sub
-    Private Sub gain4_text_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain4_text.KeyDown
-        Dim gainpos_data As String
-        gainpos_data = gain4_text.Text
+    Private Sub gain4_text_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain4_text.KeyDown
+        Dim gain_value As String
+        gain_value = gain4_text.Text
         If e.KeyCode = Windows.Forms.Keys.Return Then
             gain_ScrollBar4.Value = gain4_text.Text
-            send_com("ch4gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
+            send_com("ch4gain" & GAIN_POS & "=" & gain_value, READ_DATA)
         End If
     End Sub
-    Private Sub gain5_text_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain5_text.KeyDown
-        Dim gainpos_data As String
-        gainpos_data = gain5_text.Text
+    Private Sub gain5_text_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain5_text.KeyDown
+        Dim gain_value As String
+        gain_value = gain5_text.Text
         If e.KeyCode = Windows.Forms.Keys.Return Then
             gain_ScrollBar5.Value = gain5_text.Text
-            send_com("ch5gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
+            send_com("ch5gain" & GAIN_POS & "=" & gain_value, READ_DATA)
         End If
     End Sub
-    Private Sub gain6_text_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain6_text.KeyDown
-        Dim gainpos_data As String
-        gainpos_data = gain6_text.Text
+    Private Sub gain6_text_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain6_text.KeyDown
+        Dim gain_value As String
+        gain_value = gain6_text.Text
         If e.KeyCode = Windows.Forms.Keys.Return Then
             gain_ScrollBar6.Value = gain6_text.Text
-            send_com("ch6gain" & GAIN_POS & "=" & gainpos_data, READ_DATA)
+            send_com("ch6gain" & GAIN_POS & "=" & gain_value, READ_DATA)
         End If
     End Sub
 

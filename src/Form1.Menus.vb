@@ -136,7 +136,7 @@ Partial Public Class Form1
             send_com_wait("shd_epsv")
         End If
     End Sub
-    Private Sub Save2shadedataToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Save2MenuItem.Click
+    Private Sub Save2MenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Save2MenuItem.Click
         Dim response As DialogResult
         response = MessageBox.Show("Is the setting preserved in EEPROM?", "EEPROM Save Data", MessageBoxButtons.YesNo)
         If response = vbYes Then
@@ -155,7 +155,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Load2Shadedata2ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Load2MenuItem.Click
+    Private Sub Load2MenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Load2MenuItem.Click
         Dim response As DialogResult
 
         response = MessageBox.Show("Is the setting read from EEPROM?", "Read from EEPROM", MessageBoxButtons.YesNo)

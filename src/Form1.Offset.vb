@@ -4,7 +4,7 @@ Partial Public Class Form1
     'イベントはオーバーライドではなくハンドルを使う
 
     'ゲイン
-    Private Sub gain7_text_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain7_text.KeyDown
+    Private Sub gain7_text_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain7_text.KeyDown
         ' Runs on KeyDown, not on text change, so nothing is sent until Enter is pressed. The
         ' String text is converted implicitly to the Integer Value. Non-numeric text or a value
         ' outside the scroll bar's range throws here, before send_com, so no command goes out.
@@ -15,7 +15,7 @@ Partial Public Class Form1
             send_com("ch7gain" & GAIN_POS & "=" & CInt(tmp), READ_DATA)
         End If
     End Sub
-    Private Sub gain8_text_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain8_text.KeyDown
+    Private Sub gain8_text_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain8_text.KeyDown
         Dim tmp As String = gain8_text.Text
         If e.KeyCode = Keys.Enter Then
             ' As in channel 7, the bar's whole number is sent.
@@ -23,7 +23,7 @@ Partial Public Class Form1
             send_com("ch8gain" & GAIN_POS & "=" & CInt(tmp), READ_DATA)
         End If
     End Sub
-    Private Sub gain9_text_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain9_text.KeyDown
+    Private Sub gain9_text_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain9_text.KeyDown
         Dim tmp As Integer
         If e.KeyCode = Keys.Enter Then
             ' tmp is an Integer here, so the typed text is normalised before sending: "05" goes
@@ -33,7 +33,7 @@ Partial Public Class Form1
             send_com("ch9gain" & GAIN_POS & "=" & tmp, READ_DATA)
         End If
     End Sub
-    Private Sub Gain10_text_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain10_text.KeyDown
+    Private Sub gain10_text_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain10_text.KeyDown
         Dim tmp As Integer
         If e.KeyCode = Keys.Enter Then
             tmp = gain10_text.Text
@@ -41,7 +41,7 @@ Partial Public Class Form1
             send_com("ch10gain" & GAIN_POS & "=" & tmp, READ_DATA)
         End If
     End Sub
-    Private Sub Gain11_text_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain11_text.KeyDown
+    Private Sub gain11_text_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain11_text.KeyDown
         Dim tmp As Integer
         If e.KeyCode = Keys.Enter Then
             tmp = gain11_text.Text
@@ -49,7 +49,7 @@ Partial Public Class Form1
             send_com("ch11gain" & GAIN_POS & "=" & tmp, READ_DATA)
         End If
     End Sub
-    Private Sub Gain12_text_TextChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain12_text.KeyDown
+    Private Sub gain12_text_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles gain12_text.KeyDown
         Dim tmp As Integer
         If e.KeyCode = Keys.Enter Then
             tmp = gain12_text.Text
@@ -59,7 +59,7 @@ Partial Public Class Form1
     End Sub
 
     'OFFSET
-    Private Sub Offset_TrackBar1_Scroll_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles offset_TrackBar1.Scroll
+    Private Sub offset_TrackBar1_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles offset_TrackBar1.Scroll
         ' Scroll fires only when the user moves the bar, not when Value is set in code. The
         ' Integer is converted to String once, and that string is used for both the command and
         ' the label, so they always match. Example: a value of 12 sends "ch1offset=12".
@@ -94,7 +94,7 @@ Partial Public Class Form1
         send_com("ch6offset=" & tmp, READ_DATA)
         off_dat_Label6.Text = tmp
     End Sub
-    Private Sub Offset_TrackBar7_Scroll_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles offset_TrackBar7.Scroll
+    Private Sub offset_TrackBar7_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles offset_TrackBar7.Scroll
         Dim tmp As String = offset_TrackBar7.Value
         send_com("ch7offset=" & tmp, READ_DATA)
         off_dat_Label7.Text = tmp
@@ -126,7 +126,7 @@ Partial Public Class Form1
     End Sub
 
     'ゲインの測定間隔
-    Private Sub Gap_ScrollBar_Scroll_1(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gap_ScrollBar.Scroll
+    Private Sub gap_ScrollBar_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles gap_ScrollBar.Scroll
         ' This sets the sensing interval for all channels, and it is sent as "rgb_ldelay=" plus
         ' the value. A single drag of a scroll bar raises Scroll more than once (for example while
         ' tracking and again at the end), so the same value can be sent repeatedly.

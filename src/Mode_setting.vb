@@ -1,13 +1,13 @@
 Public Class Mode_setting
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok_Button.Click
+    Private Sub ok_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok_Button.Click
         Me.Close()
     End Sub
 
     ''' <summary>
     ''' CheckedChanged fires on uncheck too; only the button being checked sends its pair.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles base_RadioButton.CheckedChanged
+    Private Sub base_RadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles base_RadioButton.CheckedChanged
         If Not base_RadioButton.Checked Then Exit Sub
 
         send_com("scan_dir=2", READ_DATA)

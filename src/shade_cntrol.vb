@@ -339,7 +339,7 @@ Public Class shade_cntrol
     ''' Runs every 4000 ms. It only acts for the four models listed, after a calibration start has
     ''' set ffc_flg.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FFC_Timer.Tick
+    Private Sub FFC_Timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FFC_Timer.Tick
         Dim aStr As String
         Dim rStr As String
 
@@ -381,7 +381,7 @@ Public Class shade_cntrol
     ''' CheckedChanged fires on uncheck as well as check, so each mask change sends two shd_mask
     ''' commands.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALL_RadioButton.CheckedChanged
+    Private Sub ALL_RadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALL_RadioButton.CheckedChanged
 
         Call send_com("shd_mask=0", READ_DATA)
 

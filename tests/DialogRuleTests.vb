@@ -1,4 +1,4 @@
-''' <summary>The rules the menu and dialog jobs rest on.</summary>
+''' <summary>The rules the menus and dialogs rest on.</summary>
 Public Class DialogRuleTests
 
     <Theory>

@@ -1,4 +1,4 @@
-''' <summary>The main window's jobs, each on a window started as a user starts it.</summary>
+''' <summary>The main window's work, each on a window started as a user starts it.</summary>
 Public Class MainWindowTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>The rules the main window's jobs rest on.</summary>
+''' <summary>The rules the main window rests on.</summary>
 Public Class RuleTests
 
     <Theory>
