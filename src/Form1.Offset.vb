@@ -59,7 +59,7 @@ Partial Public Class Form1
     End Sub
 
     'OFFSET
-    Private Sub offset_TrackBar1_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles offset_TrackBar1.Scroll
+    Private Sub Offset_TrackBar1_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles offset_TrackBar1.Scroll
         ' Scroll fires only when the user moves the bar, not when Value is set in code. The
         ' Integer is converted to String once, and that string is used for both the command and
         ' the label, so they always match. Example: a value of 12 sends "ch1offset=12".
@@ -94,7 +94,7 @@ Partial Public Class Form1
         send_com("ch6offset=" & tmp, READ_DATA)
         off_dat_Label6.Text = tmp
     End Sub
-    Private Sub offset_TrackBar7_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles offset_TrackBar7.Scroll
+    Private Sub Offset_TrackBar7_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles offset_TrackBar7.Scroll
         Dim tmp As String = offset_TrackBar7.Value
         send_com("ch7offset=" & tmp, READ_DATA)
         off_dat_Label7.Text = tmp
